@@ -1,0 +1,26 @@
+Imports System.Drawing.Text
+Public Class Form2
+    Public Property Antialias As Boolean
+
+    Private Sub Form2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        Dim fonts As FontFamily()
+        Dim col = New InstalledFontCollection()
+
+        fonts = col.Families
+        ListBox1.Items.Clear()
+        For Each myFont As FontFamily In fonts
+            ListBox1.Items.Add(myFont.Name)
+        Next
+    End Sub
+
+    Private Sub SelectFontButton_Click(sender As System.Object, e As System.EventArgs) Handles SelectFontButton.Click
+        If ListBox1.SelectedItem Is Nothing Then
+            Return
+        End If
+        ' Form1 here is the default instance, the same window the application opens as its main
+        ' form.
+        Form1.ComboBox1.Text = ListBox1.SelectedItem
+        ' Choosing the same font again adds a duplicate entry.
+        Form1.ComboBox1.Items.Add(ListBox1.SelectedItem)
+    End Sub
+End Class
