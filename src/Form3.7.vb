@@ -44,9 +44,8 @@ Partial Public Class Form3
             ' With both toggles on, the bold font is replaced by the bold-italic one. Dropping
             ' this check would lose italic whenever bold is on.
             If ButtonItalic.BackColor = Color.Coral Then
-                ' FontStyle.Bold is 1 and FontStyle.Italic is 2, so the sum is 3, the same as Or.
-                ' Adding works only because the two flags share no bit.
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                ' Or combines the two flags, Bold (1) and Italic (2), into 3.
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             ' This is reached only with bold off, so italic alone is applied here.
@@ -74,7 +73,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -97,7 +96,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -120,7 +119,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -143,7 +142,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -166,7 +165,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -189,7 +188,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -212,7 +211,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -235,7 +234,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -258,7 +257,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -281,7 +280,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -304,7 +303,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -327,7 +326,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -350,7 +349,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -373,7 +372,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -396,7 +395,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -419,7 +418,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -442,7 +441,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -466,7 +465,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -490,7 +489,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -514,7 +513,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -538,7 +537,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -562,7 +561,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -586,7 +585,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
@@ -610,7 +609,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then

@@ -105,12 +105,11 @@ Partial Public Class Form3
             If ButtonItalic.BackColor = Color.Coral Then
                 For Each item In Me.Controls
                     If item.[GetType]() Is GetType(TextBox) Then
-                        ' Bold + Italic adds flag values 1 and 2 to give 3, the same as Bold Or
-                        ' Italic. This pass overwrites the Bold-only fonts set just above.
-                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold + FontStyle.Italic)
+                        ' Bold Or Italic combines the two flags. This pass overwrites the Bold-only fonts set just above.
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold Or FontStyle.Italic)
                     End If
                 Next
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
 
         Else
@@ -162,10 +161,10 @@ Partial Public Class Form3
                     If item.[GetType]() Is GetType(TextBox) Then
                         ' As in ButtonBold_Click, the combined style replaces the Italic-only
                         ' fonts set above.
-                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold + FontStyle.Italic)
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold Or FontStyle.Italic)
                     End If
                 Next
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
 
         Else
@@ -198,11 +197,11 @@ Partial Public Class Form3
         fontSize = CInt(ComboBox1.Text)
 
         ' Only the enlarged preview follows the size, and the sample boxes stay at 11.25. Bold is
-        ' applied first and then replaced by Bold + Italic when both toggles are on.
+        ' applied first and then replaced by Bold Or Italic when both toggles are on.
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -245,7 +244,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -263,7 +262,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -280,7 +279,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -297,7 +296,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -313,7 +312,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -330,7 +329,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -347,7 +346,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
@@ -364,7 +363,7 @@ Partial Public Class Form3
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold + FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         ElseIf ButtonItalic.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
