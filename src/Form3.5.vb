@@ -498,4 +498,29 @@ Partial Public Class Form3
 
         TextSized.Text = TextBox108.Text
     End Sub
+
+    ''' <summary>
+    ''' Same as TextBox84_Click for TextBox109 through TextBox133, where the preview shows the text
+    ''' of the box that was clicked.
+    ''' </summary>
+    Private Sub TextBox109To133_Click(sender As System.Object, e As System.EventArgs) _
+            Handles TextBox109.Click, TextBox110.Click, TextBox111.Click, TextBox112.Click, TextBox113.Click,
+            TextBox114.Click, TextBox115.Click, TextBox116.Click, TextBox117.Click, TextBox118.Click,
+            TextBox119.Click, TextBox120.Click, TextBox121.Click, TextBox122.Click, TextBox123.Click,
+            TextBox124.Click, TextBox125.Click, TextBox126.Click, TextBox127.Click, TextBox128.Click,
+            TextBox129.Click, TextBox130.Click, TextBox131.Click, TextBox132.Click, TextBox133.Click
+        fontSize = ComboBox1.Text
+        If ButtonBold.BackColor = Color.Coral Then
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
+            If ButtonItalic.BackColor = Color.Coral Then
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
+            End If
+        ElseIf ButtonItalic.BackColor = Color.Coral Then
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
+        Else
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
+        End If
+
+        TextSized.Text = CType(sender, TextBox).Text
+    End Sub
 End Class

@@ -31,7 +31,7 @@ Partial Public Class Form3
     ''' This handler and the ones after it run the same steps and differ only in the sample box
     ''' whose text they copy. A change to the steps has to be made in every handler.
     ''' </summary>
-    Private Sub TextBox134_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox134_Click(sender As Object, e As EventArgs) Handles TextBox134.Click
         ' The String converts to Integer implicitly. "12" gives 12, "10.5" gives 10 and "11.5"
         ' gives 12, because halves round to even. Empty or non-numeric text throws
         ' InvalidCastException. A result of 0 or less passes here but makes the Font constructor
@@ -65,7 +65,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox135.
     ''' </summary>
-    Private Sub TextBox135_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox135_Click(sender As Object, e As EventArgs) Handles TextBox135.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -83,7 +83,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox136.
     ''' </summary>
-    Private Sub TextBox136_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox136_Click(sender As Object, e As EventArgs) Handles TextBox136.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -101,7 +101,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox137.
     ''' </summary>
-    Private Sub TextBox137_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox137_Click(sender As Object, e As EventArgs) Handles TextBox137.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -119,7 +119,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox138.
     ''' </summary>
-    Private Sub TextBox138_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox138_Click(sender As Object, e As EventArgs) Handles TextBox138.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -137,7 +137,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox139.
     ''' </summary>
-    Private Sub TextBox139_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox139_Click(sender As Object, e As EventArgs) Handles TextBox139.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -155,7 +155,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox140.
     ''' </summary>
-    Private Sub TextBox140_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox140_Click(sender As Object, e As EventArgs) Handles TextBox140.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -173,7 +173,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox141.
     ''' </summary>
-    Private Sub TextBox141_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox141_Click(sender As Object, e As EventArgs) Handles TextBox141.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -191,7 +191,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox142.
     ''' </summary>
-    Private Sub TextBox142_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox142_Click(sender As Object, e As EventArgs) Handles TextBox142.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -209,7 +209,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox143.
     ''' </summary>
-    Private Sub TextBox143_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox143_Click(sender As Object, e As EventArgs) Handles TextBox143.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -227,7 +227,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox144.
     ''' </summary>
-    Private Sub TextBox144_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox144_Click(sender As Object, e As EventArgs) Handles TextBox144.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -245,7 +245,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox145.
     ''' </summary>
-    Private Sub TextBox145_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox145_Click(sender As Object, e As EventArgs) Handles TextBox145.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -263,7 +263,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox146.
     ''' </summary>
-    Private Sub TextBox146_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox146_Click(sender As Object, e As EventArgs) Handles TextBox146.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -281,7 +281,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox147.
     ''' </summary>
-    Private Sub TextBox147_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox147_Click(sender As Object, e As EventArgs) Handles TextBox147.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -299,7 +299,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox148.
     ''' </summary>
-    Private Sub TextBox148_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox148_Click(sender As Object, e As EventArgs) Handles TextBox148.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -317,7 +317,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox149.
     ''' </summary>
-    Private Sub TextBox149_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox149_Click(sender As Object, e As EventArgs) Handles TextBox149.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -335,7 +335,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox150.
     ''' </summary>
-    Private Sub TextBox150_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox150_Click(sender As Object, e As EventArgs) Handles TextBox150.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -353,7 +353,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox151.
     ''' </summary>
-    Private Sub TextBox151_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox151_Click(sender As Object, e As EventArgs) Handles TextBox151.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -371,7 +371,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox152.
     ''' </summary>
-    Private Sub TextBox152_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox152_Click(sender As Object, e As EventArgs) Handles TextBox152.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -389,7 +389,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox153.
     ''' </summary>
-    Private Sub TextBox153_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox153_Click(sender As Object, e As EventArgs) Handles TextBox153.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -407,7 +407,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox154.
     ''' </summary>
-    Private Sub TextBox154_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox154_Click(sender As Object, e As EventArgs) Handles TextBox154.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -425,7 +425,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox155.
     ''' </summary>
-    Private Sub TextBox155_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox155_Click(sender As Object, e As EventArgs) Handles TextBox155.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -443,7 +443,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox156.
     ''' </summary>
-    Private Sub TextBox156_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox156_Click(sender As Object, e As EventArgs) Handles TextBox156.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -461,7 +461,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox157.
     ''' </summary>
-    Private Sub TextBox157_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox157_Click(sender As Object, e As EventArgs) Handles TextBox157.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -479,7 +479,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same steps as TextBox134_Click, previewing the text of TextBox158.
     ''' </summary>
-    Private Sub TextBox158_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox158_Click(sender As Object, e As EventArgs) Handles TextBox158.Click
         fontSize = ComboBox1.Text
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)

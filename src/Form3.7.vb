@@ -25,7 +25,7 @@ Partial Public Class Form3
     ''' ComboBox1 and whichever style toggles are highlighted. Every handler below repeats these
     ''' steps and differs only in the text box it copies from.
     ''' </summary>
-    Private Sub TextBox159_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox159_Click(sender As Object, e As EventArgs) Handles TextBox159.Click
         ' This is a late-bound String-to-Integer conversion. "12" gives 12, and "10.5" rounds to
         ' the nearest even integer, 10. Empty or non-numeric text throws InvalidCastException
         ' before any font is built. The Font constructor then rejects a size of zero or less with
@@ -67,7 +67,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox160.
     ''' </summary>
-    Private Sub TextBox160_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox160_Click(sender As Object, e As EventArgs) Handles TextBox160.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -90,7 +90,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox161.
     ''' </summary>
-    Private Sub TextBox161_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox161_Click(sender As Object, e As EventArgs) Handles TextBox161.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -113,7 +113,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox162.
     ''' </summary>
-    Private Sub TextBox162_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox162_Click(sender As Object, e As EventArgs) Handles TextBox162.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -136,7 +136,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox163.
     ''' </summary>
-    Private Sub TextBox163_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox163_Click(sender As Object, e As EventArgs) Handles TextBox163.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -159,7 +159,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox164.
     ''' </summary>
-    Private Sub TextBox164_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox164_Click(sender As Object, e As EventArgs) Handles TextBox164.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -182,7 +182,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox165.
     ''' </summary>
-    Private Sub TextBox165_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox165_Click(sender As Object, e As EventArgs) Handles TextBox165.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -205,7 +205,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox166.
     ''' </summary>
-    Private Sub TextBox166_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox166_Click(sender As Object, e As EventArgs) Handles TextBox166.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -228,7 +228,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox167.
     ''' </summary>
-    Private Sub TextBox167_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox167_Click(sender As Object, e As EventArgs) Handles TextBox167.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -251,7 +251,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox168.
     ''' </summary>
-    Private Sub TextBox168_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox168_Click(sender As Object, e As EventArgs) Handles TextBox168.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -274,7 +274,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox169.
     ''' </summary>
-    Private Sub TextBox169_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox169_Click(sender As Object, e As EventArgs) Handles TextBox169.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -297,7 +297,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox170.
     ''' </summary>
-    Private Sub TextBox170_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox170_Click(sender As Object, e As EventArgs) Handles TextBox170.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -320,7 +320,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox171.
     ''' </summary>
-    Private Sub TextBox171_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox171_Click(sender As Object, e As EventArgs) Handles TextBox171.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -343,7 +343,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox172.
     ''' </summary>
-    Private Sub TextBox172_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox172_Click(sender As Object, e As EventArgs) Handles TextBox172.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -366,7 +366,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox173.
     ''' </summary>
-    Private Sub TextBox173_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox173_Click(sender As Object, e As EventArgs) Handles TextBox173.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -389,7 +389,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox174.
     ''' </summary>
-    Private Sub TextBox174_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox174_Click(sender As Object, e As EventArgs) Handles TextBox174.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -412,7 +412,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox175.
     ''' </summary>
-    Private Sub TextBox175_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox175_Click(sender As Object, e As EventArgs) Handles TextBox175.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then
@@ -435,7 +435,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same rules as TextBox159_Click. It previews the text of TextBox176.
     ''' </summary>
-    Private Sub TextBox176_Click(sender As Object, e As EventArgs)
+    Private Sub TextBox176_Click(sender As Object, e As EventArgs) Handles TextBox176.Click
         fontSize = ComboBox1.Text
 
         If ButtonBold.BackColor = Color.Coral Then

@@ -24,7 +24,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Applies the chosen typeface to the sample boxes at the fixed 11.25 size.
     ''' </summary>
-    Private Sub Form3_Load(sender As Object, e As EventArgs)
+    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim item As Control
         'tamaño y tipo de fuente
         For Each item In Me.Controls

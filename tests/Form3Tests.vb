@@ -1,0 +1,122 @@
+Public Class Form3Tests
+    Inherits FormTestBase
+
+    Private Function OpenChart() As Form3
+        Forms.Form1.ComboBox1.Text = Family
+        Forms.Form1.Show()
+        Forms.Form1.ButtonChars.PerformClick()
+        Return Forms.Form3
+    End Function
+
+    <Fact>
+    Public Sub OpeningTheChartGivesTheSamplesTheFamilyChosenOnTheMainWindow()
+        Dim chart = OpenChart()
+        Assert.True(chart.Visible)
+        For Each box In {chart.TextBox1, chart.TextBox60, chart.TextBox120, chart.TextBox187}
+            AssertFont(Family, 11.25F, FontStyle.Regular, box.Font)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("TextBox5")>
+    <InlineData("TextBox20")>
+    <InlineData("TextBox120")>
+    <InlineData("TextBox140")>
+    <InlineData("TextBox170")>
+    <InlineData("TextBox186")>
+    Public Sub ClickingASampleShowsItInThePreviewAtTheComboSize(name As String)
+        Dim chart = OpenChart()
+        chart.ComboBox1.Text = "24"
+        Dim box = chart.Controls(name)
+        Click(box)
+        Assert.Equal(box.Text, chart.TextSized.Text)
+        AssertFont(Family, 24, FontStyle.Regular, chart.TextSized.Font)
+    End Sub
+
+    <Fact>
+    Public Sub ANewSizeInTheComboResizesThePreview()
+        Dim chart = OpenChart()
+        Click(chart.TextBox30)
+        chart.ComboBox1.SelectedItem = "36"
+        AssertFont(Family, 36, FontStyle.Regular, chart.TextSized.Font)
+    End Sub
+
+    <Fact>
+    Public Sub BoldAndItalicToggleTheSamplesAndThePreviewAndKeepEachOther()
+        Dim chart = OpenChart()
+        chart.ComboBox1.Text = "20"
+        Click(chart.TextBox2)
+        Dim steps = {
+            (chart.ButtonBold, FontStyle.Bold),
+            (chart.ButtonItalic, FontStyle.Bold Or FontStyle.Italic),
+            (chart.ButtonBold, FontStyle.Italic),
+            (chart.ButtonBold, FontStyle.Bold Or FontStyle.Italic),
+            (chart.ButtonItalic, FontStyle.Bold),
+            (chart.ButtonBold, FontStyle.Regular),
+            (chart.ButtonItalic, FontStyle.Italic),
+            (chart.ButtonItalic, FontStyle.Regular)}
+        For Each [step] In steps
+            [step].Item1.PerformClick()
+            AssertFont(Family, 11.25F, [step].Item2, chart.TextBox2.Font)
+            AssertFont(Family, 20, [step].Item2, chart.TextSized.Font)
+        Next
+        Click(chart.TextBox150)
+        AssertFont(Family, 20, FontStyle.Regular, chart.TextSized.Font)
+    End Sub
+
+    <Fact>
+    Public Sub AStyleChosenBeforeTheClickShapesThePreview()
+        Dim chart = OpenChart()
+        chart.ComboBox1.Text = "16"
+        chart.ButtonBold.PerformClick()
+        chart.ButtonItalic.PerformClick()
+        Click(chart.TextBox115)
+        AssertFont(Family, 16, FontStyle.Bold Or FontStyle.Italic, chart.TextSized.Font)
+        chart.ButtonBold.PerformClick()
+        Click(chart.TextBox165)
+        AssertFont(Family, 16, FontStyle.Italic, chart.TextSized.Font)
+    End Sub
+
+    <Fact>
+    Public Sub WhiteOnDarkTogglesThePreviewColours()
+        Dim chart = OpenChart()
+        chart.NegaButton.PerformClick()
+        Assert.Equal(Color.FromArgb(64, 64, 64).ToArgb(), chart.TextSized.BackColor.ToArgb())
+        Assert.Equal(Color.White, chart.TextSized.ForeColor)
+        chart.NegaButton.PerformClick()
+        Assert.Equal(SystemColors.Window, chart.TextSized.BackColor)
+        Assert.Equal(SystemColors.WindowText, chart.TextSized.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub ChangedFontReappliesTheFamilyAndClearsTheToggles()
+        Dim chart = OpenChart()
+        chart.ButtonBold.PerformClick()
+        chart.ButtonItalic.PerformClick()
+        Forms.Form1.ComboBox1.Text = OtherFamily
+        chart.ButtonChangedFont.PerformClick()
+        AssertFont(OtherFamily, 11.25F, FontStyle.Regular, chart.TextBox100.Font)
+        Assert.NotEqual(Color.Coral, chart.ButtonBold.BackColor)
+        Assert.NotEqual(Color.Coral, chart.ButtonItalic.BackColor)
+        Click(chart.TextBox100)
+        Assert.Equal(FontStyle.Regular, chart.TextSized.Font.Style)
+    End Sub
+
+    <Fact>
+    Public Sub CloseClosesTheChart()
+        Dim chart = OpenChart()
+        chart.ButtonClose.PerformClick()
+        Assert.True(chart.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ASizeThatIsNoNumberLeavesThePreviewAsItWas()
+        Dim chart = OpenChart()
+        chart.ComboBox1.Text = "24"
+        Click(chart.TextBox9)
+        chart.ComboBox1.Text = "大"
+        Assert.Throws(Of InvalidCastException)(Sub() Click(chart.TextBox125))
+        Assert.Equal(chart.TextBox9.Text, chart.TextSized.Text)
+        AssertFont(Family, 24, FontStyle.Regular, chart.TextSized.Font)
+    End Sub
+End Class
