@@ -46,20 +46,11 @@ Public Class Form3Tests
         Dim chart = OpenChart()
         chart.ComboBox1.Text = "20"
         Click(chart.TextBox2)
-        Dim steps = {
-            (chart.ButtonBold, FontStyle.Bold),
-            (chart.ButtonItalic, FontStyle.Bold Or FontStyle.Italic),
-            (chart.ButtonBold, FontStyle.Italic),
-            (chart.ButtonBold, FontStyle.Bold Or FontStyle.Italic),
-            (chart.ButtonItalic, FontStyle.Bold),
-            (chart.ButtonBold, FontStyle.Regular),
-            (chart.ButtonItalic, FontStyle.Italic),
-            (chart.ButtonItalic, FontStyle.Regular)}
-        For Each [step] In steps
-            [step].Item1.PerformClick()
-            AssertFont(Family, 11.25F, [step].Item2, chart.TextBox2.Font)
-            AssertFont(Family, 20, [step].Item2, chart.TextSized.Font)
-        Next
+        AssertStyleToggles(chart.ButtonBold, chart.ButtonItalic,
+            Sub(style)
+                AssertFont(Family, 11.25F, style, chart.TextBox2.Font)
+                AssertFont(Family, 20, style, chart.TextSized.Font)
+            End Sub)
         Click(chart.TextBox150)
         AssertFont(Family, 20, FontStyle.Regular, chart.TextSized.Font)
     End Sub
@@ -80,12 +71,7 @@ Public Class Form3Tests
     <Fact>
     Public Sub WhiteOnDarkTogglesThePreviewColours()
         Dim chart = OpenChart()
-        chart.NegaButton.PerformClick()
-        Assert.Equal(Color.FromArgb(64, 64, 64).ToArgb(), chart.TextSized.BackColor.ToArgb())
-        Assert.Equal(Color.White, chart.TextSized.ForeColor)
-        chart.NegaButton.PerformClick()
-        Assert.Equal(SystemColors.Window, chart.TextSized.BackColor)
-        Assert.Equal(SystemColors.WindowText, chart.TextSized.ForeColor)
+        AssertWhiteOnDarkToggles(chart.NegaButton, chart.TextSized)
     End Sub
 
     <Fact>

@@ -45,30 +45,14 @@ Public Class Form4Tests
     Public Sub BoldAndItalicToggleAtTheHeldSizeAndKeepEachOther()
         Dim window = Display()
         window.ButtonPrDisp9pt.PerformClick()
-        Dim steps = {
-            (window.ButtonBoldPrefered, FontStyle.Bold),
-            (window.ButtonItalicPrefered, FontStyle.Bold Or FontStyle.Italic),
-            (window.ButtonBoldPrefered, FontStyle.Italic),
-            (window.ButtonBoldPrefered, FontStyle.Bold Or FontStyle.Italic),
-            (window.ButtonItalicPrefered, FontStyle.Bold),
-            (window.ButtonBoldPrefered, FontStyle.Regular),
-            (window.ButtonItalicPrefered, FontStyle.Italic),
-            (window.ButtonItalicPrefered, FontStyle.Regular)}
-        For Each [step] In steps
-            [step].Item1.PerformClick()
-            AssertFont(Family, 9, [step].Item2, window.TextBox1.Font)
-        Next
+        AssertStyleToggles(window.ButtonBoldPrefered, window.ButtonItalicPrefered,
+            Sub(style) AssertFont(Family, 9, style, window.TextBox1.Font))
     End Sub
 
     <Fact>
     Public Sub WhiteOnDarkTogglesTheDisplayColours()
         Dim window = Display()
-        window.NegaButtonPrefered.PerformClick()
-        Assert.Equal(Color.FromArgb(64, 64, 64).ToArgb(), window.TextBox1.BackColor.ToArgb())
-        Assert.Equal(Color.White, window.TextBox1.ForeColor)
-        window.NegaButtonPrefered.PerformClick()
-        Assert.Equal(SystemColors.Window, window.TextBox1.BackColor)
-        Assert.Equal(SystemColors.WindowText, window.TextBox1.ForeColor)
+        AssertWhiteOnDarkToggles(window.NegaButtonPrefered, window.TextBox1)
     End Sub
 
     <Fact>
