@@ -4,11 +4,21 @@ Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Holds the size from the most recent sample click and is 0 until the first click. It is
-    ''' written before the font is built, so if the Font constructor throws, it keeps a size that
-    ''' was never shown.
+    ''' Holds the preview size in points, fractions such as 10.5 included. ReadFontSize sets it
+    ''' from ComboBox1 when a size is chosen and on every sample click.
     ''' </summary>
-    Public fontSize As Integer
+    Public fontSize As Single
+
+    ''' <summary>
+    ''' Reads ComboBox1 into fontSize and returns True. Empty text, text that is no number, and a
+    ''' size of 0 or less return False and keep fontSize, so the caller leaves the preview as it was.
+    ''' </summary>
+    Private Function ReadFontSize() As Boolean
+        Dim size As Single
+        If Not Single.TryParse(ComboBox1.Text, size) OrElse size <= 0 Then Return False
+        fontSize = size
+        Return True
+    End Function
 
     ''' <summary>
     ''' Each sample box from 9 through 33 has its own Click handler bound through Handles, and all
@@ -44,11 +54,9 @@ Partial Public Class Form3
     Friend WithEvents TextBox33 As System.Windows.Forms.TextBox
 
     Private Sub TextBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.Click
-        ' Visual Basic's implicit string conversion turns ComboBox1.Text into an Integer. It
-        ' parses a number and rounds half to even, so "10.5" gives 10 and "11.5" gives 12. Empty
-        ' or non-numeric text throws InvalidCastException before any font is built, and the
-        ' preview stays as it was.
-        fontSize = ComboBox1.Text
+        ' "10.5" gives 10.5 pt. A size that is no positive number ends the click before any font
+        ' is built, and the preview stays as it was.
+        If Not ReadFontSize() Then Return
 
         ' The toggle state lives only in BackColor. Color equality also compares the named-colour
         ' identity, so a button set through Color.FromArgb with the same values as Coral does not
@@ -84,7 +92,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox10's text is copied.
     ''' </summary>
     Private Sub TextBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -105,7 +113,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox11's text is copied.
     ''' </summary>
     Private Sub TextBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -126,7 +134,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox12's text is copied.
     ''' </summary>
     Private Sub TextBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -147,7 +155,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox13's text is copied.
     ''' </summary>
     Private Sub TextBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox13.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -168,7 +176,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox14's text is copied.
     ''' </summary>
     Private Sub TextBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox14.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -189,7 +197,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox15's text is copied.
     ''' </summary>
     Private Sub TextBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox15.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -210,7 +218,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox16's text is copied.
     ''' </summary>
     Private Sub TextBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox16.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -231,7 +239,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox17's text is copied.
     ''' </summary>
     Private Sub TextBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox17.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -252,7 +260,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox18's text is copied.
     ''' </summary>
     Private Sub TextBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox18.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -273,7 +281,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox19's text is copied.
     ''' </summary>
     Private Sub TextBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox19.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -294,7 +302,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox20's text is copied.
     ''' </summary>
     Private Sub TextBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox20.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -315,7 +323,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox21's text is copied.
     ''' </summary>
     Private Sub TextBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox21.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -336,7 +344,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox22's text is copied.
     ''' </summary>
     Private Sub TextBox22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox22.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -357,7 +365,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox23's text is copied.
     ''' </summary>
     Private Sub TextBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox23.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -378,7 +386,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox24's text is copied.
     ''' </summary>
     Private Sub TextBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox24.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -399,7 +407,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox25's text is copied.
     ''' </summary>
     Private Sub TextBox25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox25.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -420,7 +428,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox26's text is copied.
     ''' </summary>
     Private Sub TextBox26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox26.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -441,7 +449,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox27's text is copied.
     ''' </summary>
     Private Sub TextBox27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox27.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -462,7 +470,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox28's text is copied.
     ''' </summary>
     Private Sub TextBox28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox28.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -483,7 +491,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox29's text is copied.
     ''' </summary>
     Private Sub TextBox29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox29.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -504,7 +512,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox30's text is copied.
     ''' </summary>
     Private Sub TextBox30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox30.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -525,7 +533,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox31's text is copied.
     ''' </summary>
     Private Sub TextBox31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox31.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -546,7 +554,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox32's text is copied.
     ''' </summary>
     Private Sub TextBox32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox32.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
@@ -567,7 +575,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox9_Click; only TextBox33's text is copied.
     ''' </summary>
     Private Sub TextBox33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox33.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)

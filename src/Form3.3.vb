@@ -36,12 +36,9 @@ Partial Public Class Form3
     ''' this box's text at that font.
     ''' </summary>
     Private Sub TextBox34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox34.Click
-        ' The size comes from an implicit String to Integer conversion. Empty or non-numeric text
-        ' throws InvalidCastException before the preview's font or text is touched. Decimal text
-        ' is rounded to the nearest even whole number, so "10.5" gives 10 and "11.5" gives 12.
-        ' Zero or a negative number passes this line, but the Font constructor below then throws
-        ' ArgumentException.
-        fontSize = ComboBox1.Text
+        ' Empty or non-numeric text, zero or a negative number ends the click here, before the
+        ' preview's font or text is touched. Decimal text is kept, so "10.5" gives 10.5 pt.
+        If Not ReadFontSize() Then Return
         ' Color equality compares the named-color state as well as the ARGB value. A toggle counts
         ' as on only if its BackColor was set to Color.Coral itself. Color.FromArgb with the same
         ' channel values compares unequal and reads as off.
@@ -75,7 +72,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox35.
     ''' </summary>
     Private Sub TextBox35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox35.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -93,7 +90,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox36.
     ''' </summary>
     Private Sub TextBox36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox36.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -111,7 +108,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox37.
     ''' </summary>
     Private Sub TextBox37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox37.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -129,7 +126,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox38.
     ''' </summary>
     Private Sub TextBox38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox38.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -147,7 +144,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox39.
     ''' </summary>
     Private Sub TextBox39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox39.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -165,7 +162,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox40.
     ''' </summary>
     Private Sub TextBox40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox40.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -183,7 +180,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox41.
     ''' </summary>
     Private Sub TextBox41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox41.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -201,7 +198,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox42.
     ''' </summary>
     Private Sub TextBox42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox42.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -219,7 +216,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox43.
     ''' </summary>
     Private Sub TextBox43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox43.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -237,7 +234,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox44.
     ''' </summary>
     Private Sub TextBox44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox44.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -255,7 +252,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox45.
     ''' </summary>
     Private Sub TextBox45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox45.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -273,7 +270,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox46.
     ''' </summary>
     Private Sub TextBox46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox46.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -291,7 +288,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox47.
     ''' </summary>
     Private Sub TextBox47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox47.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -309,7 +306,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox48.
     ''' </summary>
     Private Sub TextBox48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox48.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -327,7 +324,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox49.
     ''' </summary>
     Private Sub TextBox49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox49.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -345,7 +342,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox50.
     ''' </summary>
     Private Sub TextBox50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox50.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -363,7 +360,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox51.
     ''' </summary>
     Private Sub TextBox51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox51.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -381,7 +378,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox52.
     ''' </summary>
     Private Sub TextBox52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox52.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -399,7 +396,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox53.
     ''' </summary>
     Private Sub TextBox53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox53.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -417,7 +414,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox54.
     ''' </summary>
     Private Sub TextBox54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox54.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -435,7 +432,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox55.
     ''' </summary>
     Private Sub TextBox55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox55.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -453,7 +450,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox56.
     ''' </summary>
     Private Sub TextBox56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox56.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -471,7 +468,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox57.
     ''' </summary>
     Private Sub TextBox57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox57.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -489,7 +486,7 @@ Partial Public Class Form3
     ''' Same rules as the TextBox34 handler; the text comes from TextBox58.
     ''' </summary>
     Private Sub TextBox58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox58.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New System.Drawing.Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then

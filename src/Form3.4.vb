@@ -36,11 +36,9 @@ Partial Public Class Form3
     ''' selection governs every preview here.
     ''' </summary>
     Private Sub TextBox59_Click(sender As Object, e As EventArgs) Handles TextBox59.Click
-        ' This is an implicit String to Integer conversion. "14" gives 14, and "10.5" is rounded
-        ' to even, giving 10. Empty or non-numeric text throws InvalidCastException here, before
-        ' anything in the preview changes. A size of 0 or below makes the Font constructor throw
-        ' ArgumentException.
-        fontSize = ComboBox1.Text
+        ' "14" gives 14 pt and "10.5" gives 10.5 pt. Empty or non-numeric text, or a size of 0 or
+        ' below, ends the click here, before anything in the preview changes.
+        If Not ReadFontSize() Then Return
 
         ' With bold on, a bold font is set first and replaced by Bold Or Italic if italic is also
         ' on. So the both-on case is handled inside this branch, and the ElseIf below covers only
@@ -69,7 +67,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox60.
     ''' </summary>
     Private Sub TextBox60_Click(sender As Object, e As EventArgs) Handles TextBox60.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -89,7 +87,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox61.
     ''' </summary>
     Private Sub TextBox61_Click(sender As Object, e As EventArgs) Handles TextBox61.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -109,7 +107,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox62.
     ''' </summary>
     Private Sub TextBox62_Click(sender As Object, e As EventArgs) Handles TextBox62.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -129,7 +127,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox63.
     ''' </summary>
     Private Sub TextBox63_Click(sender As Object, e As EventArgs) Handles TextBox63.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -149,7 +147,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox64.
     ''' </summary>
     Private Sub TextBox64_Click(sender As Object, e As EventArgs) Handles TextBox64.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -169,7 +167,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox65.
     ''' </summary>
     Private Sub TextBox65_Click(sender As Object, e As EventArgs) Handles TextBox65.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -189,7 +187,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox66.
     ''' </summary>
     Private Sub TextBox66_Click(sender As Object, e As EventArgs) Handles TextBox66.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -209,7 +207,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox67.
     ''' </summary>
     Private Sub TextBox67_Click(sender As Object, e As EventArgs) Handles TextBox67.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -229,7 +227,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox68.
     ''' </summary>
     Private Sub TextBox68_Click(sender As Object, e As EventArgs) Handles TextBox68.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -249,7 +247,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox69.
     ''' </summary>
     Private Sub TextBox69_Click(sender As Object, e As EventArgs) Handles TextBox69.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -269,7 +267,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox70.
     ''' </summary>
     Private Sub TextBox70_Click(sender As Object, e As EventArgs) Handles TextBox70.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -289,7 +287,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox71.
     ''' </summary>
     Private Sub TextBox71_Click(sender As Object, e As EventArgs) Handles TextBox71.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -309,7 +307,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox72.
     ''' </summary>
     Private Sub TextBox72_Click(sender As Object, e As EventArgs) Handles TextBox72.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -329,7 +327,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox73.
     ''' </summary>
     Private Sub TextBox73_Click(sender As Object, e As EventArgs) Handles TextBox73.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -349,7 +347,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox74.
     ''' </summary>
     Private Sub TextBox74_Click(sender As Object, e As EventArgs) Handles TextBox74.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -369,7 +367,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox75.
     ''' </summary>
     Private Sub TextBox75_Click(sender As Object, e As EventArgs) Handles TextBox75.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -389,7 +387,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox76.
     ''' </summary>
     Private Sub TextBox76_Click(sender As Object, e As EventArgs) Handles TextBox76.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -409,7 +407,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox77.
     ''' </summary>
     Private Sub TextBox77_Click(sender As Object, e As EventArgs) Handles TextBox77.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -429,7 +427,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox78.
     ''' </summary>
     Private Sub TextBox78_Click(sender As Object, e As EventArgs) Handles TextBox78.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -449,7 +447,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox79.
     ''' </summary>
     Private Sub TextBox79_Click(sender As Object, e As EventArgs) Handles TextBox79.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -469,7 +467,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox80.
     ''' </summary>
     Private Sub TextBox80_Click(sender As Object, e As EventArgs) Handles TextBox80.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -489,7 +487,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox81.
     ''' </summary>
     Private Sub TextBox81_Click(sender As Object, e As EventArgs) Handles TextBox81.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -509,7 +507,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox82.
     ''' </summary>
     Private Sub TextBox82_Click(sender As Object, e As EventArgs) Handles TextBox82.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -529,7 +527,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox59_Click, previewing TextBox83.
     ''' </summary>
     Private Sub TextBox83_Click(sender As Object, e As EventArgs) Handles TextBox83.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)

@@ -37,11 +37,9 @@ Partial Public Class Form3
     ''' change to any of them on the next click.
     ''' </summary>
     Private Sub TextBox84_Click(sender As System.Object, e As System.EventArgs) Handles TextBox84.Click
-        ' The size text is converted implicitly to Integer. Empty or non-numeric text throws
-        ' InvalidCastException here, before the preview changes. A fractional entry is rounded to
-        ' a whole number, so sizes between whole points are never shown. A size of 0 or less makes
-        ' the Font constructor below throw ArgumentException.
-        fontSize = ComboBox1.Text
+        ' Empty or non-numeric text, or a size of 0 or less, ends the click here, before the
+        ' preview changes. A fractional entry such as "10.5" is shown at that size.
+        If Not ReadFontSize() Then Return
         ' Bold is tested first, so the italic check nested inside only runs when bold is on. The
         ' ElseIf handles italic alone. Moving the italic test out of the nesting would let the
         ' later assignment drop the bold style.
@@ -69,7 +67,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox85's text.
     ''' </summary>
     Private Sub TextBox85_Click(sender As System.Object, e As System.EventArgs) Handles TextBox85.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -87,7 +85,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox86's text.
     ''' </summary>
     Private Sub TextBox86_Click(sender As System.Object, e As System.EventArgs) Handles TextBox86.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -105,7 +103,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox87's text.
     ''' </summary>
     Private Sub TextBox87_Click(sender As System.Object, e As System.EventArgs) Handles TextBox87.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -123,7 +121,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox88's text.
     ''' </summary>
     Private Sub TextBox88_Click(sender As System.Object, e As System.EventArgs) Handles TextBox88.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -141,7 +139,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox89's text.
     ''' </summary>
     Private Sub TextBox89_Click(sender As System.Object, e As System.EventArgs) Handles TextBox89.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -159,7 +157,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox90's text.
     ''' </summary>
     Private Sub TextBox90_Click(sender As System.Object, e As System.EventArgs) Handles TextBox90.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -177,7 +175,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox91's text.
     ''' </summary>
     Private Sub TextBox91_Click(sender As System.Object, e As System.EventArgs) Handles TextBox91.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -195,7 +193,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox92's text.
     ''' </summary>
     Private Sub TextBox92_Click(sender As System.Object, e As System.EventArgs) Handles TextBox92.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -213,7 +211,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox93's text.
     ''' </summary>
     Private Sub TextBox93_Click(sender As System.Object, e As System.EventArgs) Handles TextBox93.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -231,7 +229,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox94's text.
     ''' </summary>
     Private Sub TextBox94_Click(sender As System.Object, e As System.EventArgs) Handles TextBox94.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -249,7 +247,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox95's text.
     ''' </summary>
     Private Sub TextBox95_Click(sender As System.Object, e As System.EventArgs) Handles TextBox95.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -267,7 +265,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox96's text.
     ''' </summary>
     Private Sub TextBox96_Click(sender As System.Object, e As System.EventArgs) Handles TextBox96.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -285,7 +283,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox97's text.
     ''' </summary>
     Private Sub TextBox97_Click(sender As System.Object, e As System.EventArgs) Handles TextBox97.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -303,7 +301,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox98's text.
     ''' </summary>
     Private Sub TextBox98_Click(sender As System.Object, e As System.EventArgs) Handles TextBox98.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -321,7 +319,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox99's text.
     ''' </summary>
     Private Sub TextBox99_Click(sender As System.Object, e As System.EventArgs) Handles TextBox99.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -339,7 +337,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox100's text.
     ''' </summary>
     Private Sub TextBox100_Click(sender As System.Object, e As System.EventArgs) Handles TextBox100.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -357,7 +355,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox101's text.
     ''' </summary>
     Private Sub TextBox101_Click(sender As System.Object, e As System.EventArgs) Handles TextBox101.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -375,7 +373,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox102's text.
     ''' </summary>
     Private Sub TextBox102_Click(sender As System.Object, e As System.EventArgs) Handles TextBox102.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -393,7 +391,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox103's text.
     ''' </summary>
     Private Sub TextBox103_Click(sender As System.Object, e As System.EventArgs) Handles TextBox103.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -411,7 +409,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox104's text.
     ''' </summary>
     Private Sub TextBox104_Click(sender As System.Object, e As System.EventArgs) Handles TextBox104.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -429,7 +427,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox105's text.
     ''' </summary>
     Private Sub TextBox105_Click(sender As System.Object, e As System.EventArgs) Handles TextBox105.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -447,7 +445,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox106's text.
     ''' </summary>
     Private Sub TextBox106_Click(sender As System.Object, e As System.EventArgs) Handles TextBox106.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -465,7 +463,7 @@ Partial Public Class Form3
     ''' Same as TextBox84_Click, but the preview shows TextBox107's text.
     ''' </summary>
     Private Sub TextBox107_Click(sender As System.Object, e As System.EventArgs) Handles TextBox107.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -484,7 +482,7 @@ Partial Public Class Form3
     ''' size logic has to be made in all 25 handlers to keep the boxes consistent.
     ''' </summary>
     Private Sub TextBox108_Click(sender As System.Object, e As System.EventArgs) Handles TextBox108.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -509,7 +507,7 @@ Partial Public Class Form3
             TextBox119.Click, TextBox120.Click, TextBox121.Click, TextBox122.Click, TextBox123.Click,
             TextBox124.Click, TextBox125.Click, TextBox126.Click, TextBox127.Click, TextBox128.Click,
             TextBox129.Click, TextBox130.Click, TextBox131.Click, TextBox132.Click, TextBox133.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then

@@ -32,11 +32,9 @@ Partial Public Class Form3
     ''' whose text they copy. A change to the steps has to be made in every handler.
     ''' </summary>
     Private Sub TextBox134_Click(sender As Object, e As EventArgs) Handles TextBox134.Click
-        ' The String converts to Integer implicitly. "12" gives 12, "10.5" gives 10 and "11.5"
-        ' gives 12, because halves round to even. Empty or non-numeric text throws
-        ' InvalidCastException. A result of 0 or less passes here but makes the Font constructor
-        ' throw ArgumentException.
-        fontSize = ComboBox1.Text
+        ' "12" gives 12 pt and "10.5" gives 10.5 pt. Empty or non-numeric text, or a size of 0 or
+        ' less, ends the click here and leaves the preview as it was.
+        If Not ReadFontSize() Then Return
         ' Bold is tested first and Italic is tested inside it, so the four toggle combinations map
         ' to four distinct styles.
         If ButtonBold.BackColor = Color.Coral Then
@@ -66,7 +64,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox135.
     ''' </summary>
     Private Sub TextBox135_Click(sender As Object, e As EventArgs) Handles TextBox135.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -84,7 +82,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox136.
     ''' </summary>
     Private Sub TextBox136_Click(sender As Object, e As EventArgs) Handles TextBox136.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -102,7 +100,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox137.
     ''' </summary>
     Private Sub TextBox137_Click(sender As Object, e As EventArgs) Handles TextBox137.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -120,7 +118,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox138.
     ''' </summary>
     Private Sub TextBox138_Click(sender As Object, e As EventArgs) Handles TextBox138.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -138,7 +136,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox139.
     ''' </summary>
     Private Sub TextBox139_Click(sender As Object, e As EventArgs) Handles TextBox139.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -156,7 +154,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox140.
     ''' </summary>
     Private Sub TextBox140_Click(sender As Object, e As EventArgs) Handles TextBox140.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -174,7 +172,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox141.
     ''' </summary>
     Private Sub TextBox141_Click(sender As Object, e As EventArgs) Handles TextBox141.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -192,7 +190,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox142.
     ''' </summary>
     Private Sub TextBox142_Click(sender As Object, e As EventArgs) Handles TextBox142.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -210,7 +208,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox143.
     ''' </summary>
     Private Sub TextBox143_Click(sender As Object, e As EventArgs) Handles TextBox143.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -228,7 +226,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox144.
     ''' </summary>
     Private Sub TextBox144_Click(sender As Object, e As EventArgs) Handles TextBox144.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -246,7 +244,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox145.
     ''' </summary>
     Private Sub TextBox145_Click(sender As Object, e As EventArgs) Handles TextBox145.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -264,7 +262,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox146.
     ''' </summary>
     Private Sub TextBox146_Click(sender As Object, e As EventArgs) Handles TextBox146.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -282,7 +280,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox147.
     ''' </summary>
     Private Sub TextBox147_Click(sender As Object, e As EventArgs) Handles TextBox147.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -300,7 +298,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox148.
     ''' </summary>
     Private Sub TextBox148_Click(sender As Object, e As EventArgs) Handles TextBox148.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -318,7 +316,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox149.
     ''' </summary>
     Private Sub TextBox149_Click(sender As Object, e As EventArgs) Handles TextBox149.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -336,7 +334,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox150.
     ''' </summary>
     Private Sub TextBox150_Click(sender As Object, e As EventArgs) Handles TextBox150.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -354,7 +352,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox151.
     ''' </summary>
     Private Sub TextBox151_Click(sender As Object, e As EventArgs) Handles TextBox151.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -372,7 +370,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox152.
     ''' </summary>
     Private Sub TextBox152_Click(sender As Object, e As EventArgs) Handles TextBox152.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -390,7 +388,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox153.
     ''' </summary>
     Private Sub TextBox153_Click(sender As Object, e As EventArgs) Handles TextBox153.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -408,7 +406,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox154.
     ''' </summary>
     Private Sub TextBox154_Click(sender As Object, e As EventArgs) Handles TextBox154.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -426,7 +424,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox155.
     ''' </summary>
     Private Sub TextBox155_Click(sender As Object, e As EventArgs) Handles TextBox155.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -444,7 +442,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox156.
     ''' </summary>
     Private Sub TextBox156_Click(sender As Object, e As EventArgs) Handles TextBox156.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -462,7 +460,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox157.
     ''' </summary>
     Private Sub TextBox157_Click(sender As Object, e As EventArgs) Handles TextBox157.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -480,7 +478,7 @@ Partial Public Class Form3
     ''' Same steps as TextBox134_Click, previewing the text of TextBox158.
     ''' </summary>
     Private Sub TextBox158_Click(sender As Object, e As EventArgs) Handles TextBox158.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then

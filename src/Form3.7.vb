@@ -26,11 +26,9 @@ Partial Public Class Form3
     ''' steps and differs only in the text box it copies from.
     ''' </summary>
     Private Sub TextBox159_Click(sender As Object, e As EventArgs) Handles TextBox159.Click
-        ' This is a late-bound String-to-Integer conversion. "12" gives 12, and "10.5" rounds to
-        ' the nearest even integer, 10. Empty or non-numeric text throws InvalidCastException
-        ' before any font is built. The Font constructor then rejects a size of zero or less with
-        ' ArgumentException.
-        fontSize = ComboBox1.Text
+        ' "12" gives 12 pt and "10.5" gives 10.5 pt. Empty or non-numeric text, or a size of zero
+        ' or less, ends the click before any font is built.
+        If Not ReadFontSize() Then Return
 
         ' The test compares against Color.Coral itself. A colour built with Color.FromArgb(255,
         ' 127, 80) has the same ARGB value but is not equal, because Color equality also checks
@@ -68,7 +66,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox160.
     ''' </summary>
     Private Sub TextBox160_Click(sender As Object, e As EventArgs) Handles TextBox160.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -91,7 +89,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox161.
     ''' </summary>
     Private Sub TextBox161_Click(sender As Object, e As EventArgs) Handles TextBox161.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -114,7 +112,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox162.
     ''' </summary>
     Private Sub TextBox162_Click(sender As Object, e As EventArgs) Handles TextBox162.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -137,7 +135,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox163.
     ''' </summary>
     Private Sub TextBox163_Click(sender As Object, e As EventArgs) Handles TextBox163.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -160,7 +158,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox164.
     ''' </summary>
     Private Sub TextBox164_Click(sender As Object, e As EventArgs) Handles TextBox164.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -183,7 +181,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox165.
     ''' </summary>
     Private Sub TextBox165_Click(sender As Object, e As EventArgs) Handles TextBox165.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -206,7 +204,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox166.
     ''' </summary>
     Private Sub TextBox166_Click(sender As Object, e As EventArgs) Handles TextBox166.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -229,7 +227,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox167.
     ''' </summary>
     Private Sub TextBox167_Click(sender As Object, e As EventArgs) Handles TextBox167.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -252,7 +250,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox168.
     ''' </summary>
     Private Sub TextBox168_Click(sender As Object, e As EventArgs) Handles TextBox168.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -275,7 +273,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox169.
     ''' </summary>
     Private Sub TextBox169_Click(sender As Object, e As EventArgs) Handles TextBox169.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -298,7 +296,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox170.
     ''' </summary>
     Private Sub TextBox170_Click(sender As Object, e As EventArgs) Handles TextBox170.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -321,7 +319,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox171.
     ''' </summary>
     Private Sub TextBox171_Click(sender As Object, e As EventArgs) Handles TextBox171.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -344,7 +342,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox172.
     ''' </summary>
     Private Sub TextBox172_Click(sender As Object, e As EventArgs) Handles TextBox172.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -367,7 +365,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox173.
     ''' </summary>
     Private Sub TextBox173_Click(sender As Object, e As EventArgs) Handles TextBox173.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -390,7 +388,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox174.
     ''' </summary>
     Private Sub TextBox174_Click(sender As Object, e As EventArgs) Handles TextBox174.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -413,7 +411,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox175.
     ''' </summary>
     Private Sub TextBox175_Click(sender As Object, e As EventArgs) Handles TextBox175.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -436,7 +434,7 @@ Partial Public Class Form3
     ''' Same rules as TextBox159_Click. It previews the text of TextBox176.
     ''' </summary>
     Private Sub TextBox176_Click(sender As Object, e As EventArgs) Handles TextBox176.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -460,7 +458,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox177_Click(sender As Object, e As EventArgs) Handles TextBox177.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -484,7 +482,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox178_Click(sender As Object, e As EventArgs) Handles TextBox178.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -508,7 +506,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox179_Click(sender As Object, e As EventArgs) Handles TextBox179.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -532,7 +530,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox180_Click(sender As Object, e As EventArgs) Handles TextBox180.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -556,7 +554,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox181_Click(sender As Object, e As EventArgs) Handles TextBox181.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -580,7 +578,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox182_Click(sender As Object, e As EventArgs) Handles TextBox182.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -604,7 +602,7 @@ Partial Public Class Form3
     ''' TextBox159_Click.
     ''' </summary>
     Private Sub TextBox183_Click(sender As Object, e As EventArgs) Handles TextBox183.Click
-        fontSize = ComboBox1.Text
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)

@@ -7,10 +7,9 @@ Partial Public Class Form3
     ''' other three as well.
     ''' </summary>
     Private Sub TextBox184_Click(sender As System.Object, e As System.EventArgs) Handles TextBox184.Click
-        ' CInt throws InvalidCastException when the size text is empty or not a number. It rounds
-        ' half to even, so "10.5" becomes 10. A size of zero or less makes the Font constructor
-        ' throw.
-        fontSize = CInt(ComboBox1.Text)
+        ' A size text that is empty, not a number, or zero or less ends the click here. "10.5"
+        ' stays 10.5.
+        If Not ReadFontSize() Then Return
 
         ' A toggle counts as on only while its BackColor is exactly Color.Coral. Any other
         ' highlight colour reads as off.
@@ -34,7 +33,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub TextBox185_Click(sender As System.Object, e As System.EventArgs) Handles TextBox185.Click
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -54,7 +53,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub TextBox186_Click(sender As System.Object, e As System.EventArgs) Handles TextBox186.Click
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -74,7 +73,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub TextBox187_Click(sender As System.Object, e As System.EventArgs) Handles TextBox187.Click
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)

@@ -192,9 +192,9 @@ Partial Public Class Form3
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' CInt rounds and throws on bad text. "12" gives 12 and "10.5" gives 10 (half to even).
-        ' Empty or non-numeric text raises InvalidCastException.
-        fontSize = CInt(ComboBox1.Text)
+        ' "12" gives 12 pt and "10.5" gives 10.5 pt. Text that is no positive number leaves the
+        ' preview as it was.
+        If Not ReadFontSize() Then Return
 
         ' Only the enlarged preview follows the size, and the sample boxes stay at 11.25. Bold is
         ' applied first and then replaced by Bold Or Italic when both toggles are on.
@@ -238,8 +238,8 @@ Partial Public Class Form3
 
 
         ' The size is re-read on every click, so the preview uses the current combo value even if
-        ' SelectedIndexChanged has not run. The same CInt rounding and exception rules apply.
-        fontSize = CInt(ComboBox1.Text)
+        ' SelectedIndexChanged has not run. The same ReadFontSize rules apply.
+        If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
@@ -258,7 +258,7 @@ Partial Public Class Form3
 
     Private Sub TextBox2_Click(sender As Object, e As EventArgs) Handles TextBox2.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -275,7 +275,7 @@ Partial Public Class Form3
 
     Private Sub TextBox3_Click(sender As Object, e As EventArgs) Handles TextBox3.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -292,7 +292,7 @@ Partial Public Class Form3
 
     Private Sub TextBox4_Click(sender As Object, e As EventArgs) Handles TextBox4.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -308,7 +308,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub TextBox5_Click(sender As Object, e As EventArgs) Handles TextBox5.Click
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -325,7 +325,7 @@ Partial Public Class Form3
 
     Private Sub TextBox6_Click(sender As Object, e As EventArgs) Handles TextBox6.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -342,7 +342,7 @@ Partial Public Class Form3
 
     Private Sub TextBox7_Click(sender As Object, e As EventArgs) Handles TextBox7.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
@@ -359,7 +359,7 @@ Partial Public Class Form3
 
     Private Sub TextBox8_Click(sender As Object, e As EventArgs) Handles TextBox8.Click
 
-        fontSize = CInt(ComboBox1.Text)
+        If Not ReadFontSize() Then Return
         If ButtonBold.BackColor = Color.Coral Then
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then

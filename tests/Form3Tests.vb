@@ -26,11 +26,11 @@ Public Class Form3Tests
     <InlineData("TextBox186")>
     Public Sub ClickingASampleShowsItInThePreviewAtTheComboSize(name As String)
         Dim chart = OpenChart()
-        chart.ComboBox1.Text = "24"
+        chart.ComboBox1.Text = "10.5"
         Dim box = chart.Controls(name)
         Click(box)
         Assert.Equal(box.Text, chart.TextSized.Text)
-        AssertFont(Family, 24, FontStyle.Regular, chart.TextSized.Font)
+        AssertFont(Family, 10.5F, FontStyle.Regular, chart.TextSized.Font)
     End Sub
 
     <Fact>
@@ -39,6 +39,8 @@ Public Class Form3Tests
         Click(chart.TextBox30)
         chart.ComboBox1.SelectedItem = "36"
         AssertFont(Family, 36, FontStyle.Regular, chart.TextSized.Font)
+        chart.ComboBox1.SelectedItem = "10.5"
+        AssertFont(Family, 10.5F, FontStyle.Regular, chart.TextSized.Font)
     End Sub
 
     <Fact>
@@ -95,14 +97,20 @@ Public Class Form3Tests
         Assert.True(chart.IsDisposed)
     End Sub
 
-    <Fact>
-    Public Sub ASizeThatIsNoNumberLeavesThePreviewAsItWas()
+    <Theory>
+    <InlineData("大")>
+    <InlineData("")>
+    <InlineData("0")>
+    Public Sub ASizeThatIsNoPositiveNumberLeavesThePreviewAsItWas(size As String)
         Dim chart = OpenChart()
         chart.ComboBox1.Text = "24"
         Click(chart.TextBox9)
-        chart.ComboBox1.Text = "大"
-        Assert.Throws(Of InvalidCastException)(Sub() Click(chart.TextBox125))
+        chart.ComboBox1.Text = size
+        For Each name In {"TextBox5", "TextBox20", "TextBox40", "TextBox70", "TextBox90", "TextBox125", "TextBox140", "TextBox170", "TextBox186"}
+            Click(chart.Controls(name))
+        Next
+        chart.ButtonBold.PerformClick()
         Assert.Equal(chart.TextBox9.Text, chart.TextSized.Text)
-        AssertFont(Family, 24, FontStyle.Regular, chart.TextSized.Font)
+        AssertFont(Family, 24, FontStyle.Bold, chart.TextSized.Font)
     End Sub
 End Class
