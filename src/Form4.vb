@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Form4
 
-    Public fontSize As Integer
+    Public fontSize As Single
     Public Property Antialias As Boolean
 
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -120,9 +120,10 @@ Public Class Form4
 
     Private Sub ButtonBoldPrefered_Click(sender As Object, e As EventArgs) Handles ButtonBoldPrefered.Click
 
-        ' TextBox2 must hold a number, which is only true after the display or a size button has
-        ' been clicked. fontSize holds whole points.
-        fontSize = CInt(TextBox2.Text)
+        ' TextBox2 holds a number only after the display or a size button has been clicked; until
+        ' then the toggle does nothing. fontSize keeps half points such as 10.5.
+        If TextBox2.Text = "" Then Return
+        fontSize = CSng(TextBox2.Text)
 
         ' Toggles bold while keeping the italic state, so the four style combinations follow the
         ' two button colours.
@@ -148,7 +149,8 @@ Public Class Form4
 
     Private Sub ButtonItalicPrefered_Click(sender As Object, e As EventArgs) Handles ButtonItalicPrefered.Click
 
-        fontSize = CInt(TextBox2.Text)
+        If TextBox2.Text = "" Then Return
+        fontSize = CSng(TextBox2.Text)
 
         If ButtonItalicPrefered.BackColor = Color.Coral Then
             ButtonItalicPrefered.BackColor = SystemColors.Control

@@ -44,9 +44,20 @@ Public Class Form4Tests
     <Fact>
     Public Sub BoldAndItalicToggleAtTheHeldSizeAndKeepEachOther()
         Dim window = Display()
-        window.ButtonPrDisp9pt.PerformClick()
+        window.ButtonPrDisp10pt.PerformClick()
         AssertStyleToggles(window.ButtonBoldPrefered, window.ButtonItalicPrefered,
-            Sub(style) AssertFont(Family, 9, style, window.TextBox1.Font))
+            Sub(style) AssertFont(Family, 10.5F, style, window.TextBox1.Font))
+    End Sub
+
+    <Fact>
+    Public Sub BoldAndItalicBeforeAnyDisplayDoNothing()
+        Forms.Form1.Show()
+        Forms.Form1.ButtonPrefered.PerformClick()
+        Dim window = Forms.Form4
+        window.ButtonBoldPrefered.PerformClick()
+        window.ButtonItalicPrefered.PerformClick()
+        Assert.NotEqual(Color.Coral, window.ButtonBoldPrefered.BackColor)
+        Assert.NotEqual(Color.Coral, window.ButtonItalicPrefered.BackColor)
     End Sub
 
     <Fact>
