@@ -11,6 +11,7 @@ Public Class Form2
         For Each myFont As FontFamily In fonts
             ListBox1.Items.Add(myFont.Name)
         Next
+        col.Dispose()
     End Sub
 
     Private Sub SelectFontButton_Click(sender As System.Object, e As System.EventArgs) Handles SelectFontButton.Click
@@ -20,7 +21,9 @@ Public Class Form2
         ' Form1 here is the default instance, the same window the application opens as its main
         ' form.
         Form1.ComboBox1.Text = ListBox1.SelectedItem
-        ' Choosing the same font again adds a duplicate entry.
-        Form1.ComboBox1.Items.Add(ListBox1.SelectedItem)
+        ' A font chosen before is already in the list and is not added again.
+        If Not Form1.ComboBox1.Items.Contains(ListBox1.SelectedItem) Then
+            Form1.ComboBox1.Items.Add(ListBox1.SelectedItem)
+        End If
     End Sub
 End Class
