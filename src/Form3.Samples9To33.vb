@@ -66,20 +66,20 @@ Partial Public Class Form3
             ' ComboBox1 on every click, not cached. A size of 0 or less makes the Font constructor
             ' throw ArgumentException. A family name that is not installed is replaced by a
             ' default family rather than raising an error. The size is taken in points.
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
                 ' When both toggles are on, this replaces the bold-only font built just above, so
                 ' the box ends up with Bold Or Italic. The bold-only assignment stands only when
                 ' italic is off.
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             ' Reached only with bold off, so italic is the only style this branch can add.
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
                 ' The two-argument constructor gives FontStyle.Regular.
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -95,15 +95,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -116,15 +116,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -137,15 +137,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -158,15 +158,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -179,15 +179,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -200,15 +200,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -221,15 +221,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -242,15 +242,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -263,15 +263,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -284,15 +284,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -305,15 +305,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -326,15 +326,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -347,15 +347,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -368,15 +368,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -389,15 +389,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -410,15 +410,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -431,15 +431,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -452,15 +452,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -473,15 +473,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -494,15 +494,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -515,15 +515,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -536,15 +536,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -557,15 +557,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
@@ -578,15 +578,15 @@ Partial Public Class Form3
         If Not ReadFontSize() Then Return
 
         If ButtonBold.BackColor = Color.Coral Then
-            TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold)
+            TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Bold Or FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold Or FontStyle.Italic)
             End If
         Else
             If ButtonItalic.BackColor = Color.Coral Then
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize), FontStyle.Italic)
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                TextSized.Font = New Font(Form1.ComboBox1.Text, CSng(fontSize))
+                TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
             End If
         End If
 
