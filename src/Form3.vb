@@ -30,7 +30,7 @@ Partial Public Class Form3
         For Each item In Me.Controls
             ' This is an exact type match on direct children only, so TextBox subclasses and text
             ' boxes inside panels or group boxes are skipped.
-            If item.[GetType]() Is GetType(TextBox) Then
+            If item.GetType() Is GetType(TextBox) Then
                 ' Form1.ComboBox1 holds the typeface name. It is read at each rebuild, so a change
                 ' there shows here only on the next rebuild.
                 item.Font = New Font(Form1.ComboBox1.Text, 11.25F)
@@ -63,7 +63,7 @@ Partial Public Class Form3
 
         Dim item As Control
         For Each item In Me.Controls
-            If item.[GetType]() Is GetType(TextBox) Then
+            If item.GetType() Is GetType(TextBox) Then
                 item.Font = New Font(Form1.ComboBox1.Text, 11.25F)
             End If
         Next
@@ -94,7 +94,7 @@ Partial Public Class Form3
             ButtonBold.BackColor = Color.Coral
             Dim item As Control
             For Each item In Me.Controls
-                If item.[GetType]() Is GetType(TextBox) Then
+                If item.GetType() Is GetType(TextBox) Then
                     item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold)
                 End If
             Next
@@ -104,7 +104,7 @@ Partial Public Class Form3
 
             If ButtonItalic.BackColor = Color.Coral Then
                 For Each item In Me.Controls
-                    If item.[GetType]() Is GetType(TextBox) Then
+                    If item.GetType() Is GetType(TextBox) Then
                         ' Bold Or Italic combines the two flags. This pass overwrites the Bold-only fonts set just above.
                         item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold Or FontStyle.Italic)
                     End If
@@ -120,16 +120,16 @@ Partial Public Class Form3
             ButtonBold.UseVisualStyleBackColor = True
 
             If ButtonItalic.BackColor = Color.Coral Then
-                For Each item2 In Me.Controls
-                    If item2.[GetType]() Is GetType(TextBox) Then
-                        item2.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Italic)
+                For Each item In Me.Controls
+                    If item.GetType() Is GetType(TextBox) Then
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Italic)
                     End If
                 Next
                 TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Italic)
             Else
-                For Each item3 In Me.Controls
-                    If item3.[GetType]() Is GetType(TextBox) Then
-                        item3.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Regular)
+                For Each item In Me.Controls
+                    If item.GetType() Is GetType(TextBox) Then
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Regular)
                     End If
                 Next
                 TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Regular)
@@ -150,7 +150,7 @@ Partial Public Class Form3
             ButtonItalic.BackColor = Color.Coral
             Dim item As Control
             For Each item In Me.Controls
-                If item.[GetType]() Is GetType(TextBox) Then
+                If item.GetType() Is GetType(TextBox) Then
                     item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Italic)
                 End If
             Next
@@ -158,7 +158,7 @@ Partial Public Class Form3
 
             If ButtonBold.BackColor = Color.Coral Then
                 For Each item In Me.Controls
-                    If item.[GetType]() Is GetType(TextBox) Then
+                    If item.GetType() Is GetType(TextBox) Then
                         ' As in ButtonBold_Click, the combined style replaces the Italic-only
                         ' fonts set above.
                         item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold Or FontStyle.Italic)
@@ -173,16 +173,16 @@ Partial Public Class Form3
             ButtonItalic.UseVisualStyleBackColor = True
 
             If ButtonBold.BackColor = Color.Coral Then
-                For Each item2 In Me.Controls
-                    If item2.[GetType]() Is GetType(TextBox) Then
-                        item2.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold)
+                For Each item In Me.Controls
+                    If item.GetType() Is GetType(TextBox) Then
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Bold)
                     End If
                 Next
                 TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Bold)
             Else
-                For Each item3 In Me.Controls
-                    If item3.[GetType]() Is GetType(TextBox) Then
-                        item3.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Regular)
+                For Each item In Me.Controls
+                    If item.GetType() Is GetType(TextBox) Then
+                        item.Font = New Font(Form1.ComboBox1.Text, 11.25F, FontStyle.Regular)
                     End If
                 Next
                 TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize, FontStyle.Regular)
