@@ -56,7 +56,7 @@ Partial Public Class Form3
 
             End If
         End If
-        ' The text is copied last. If the size conversion or a Font constructor above throws, the
+        ' The text is copied last. If a Font constructor above throws, the
         ' preview keeps its previous text.
         TextSized.Text = TextBox159.Text
     End Sub

@@ -59,7 +59,7 @@ Partial Public Class Form3
             ' Neither toggle is on, so this overload gives FontStyle.Regular.
             TextSized.Font = New Font(Form1.ComboBox1.Text, fontSize)
         End If
-        ' Runs only after a font was built. If the conversion or a Font call throws, both the font
+        ' Runs only after a font was built. If a Font call throws, both the font
         ' and the text stay as they were after the previous click.
         TextSized.Text = TextBox59.Text
     End Sub
