@@ -3,12 +3,10 @@ Public Class Form2
     Public Property Antialias As Boolean
 
     Private Sub Form2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim fonts As FontFamily()
         Dim col = New InstalledFontCollection()
 
-        fonts = col.Families
         ListBox1.Items.Clear()
-        For Each myFont As FontFamily In fonts
+        For Each myFont As FontFamily In col.Families
             ListBox1.Items.Add(myFont.Name)
         Next
         col.Dispose()
